@@ -10,7 +10,7 @@ Partial Public Class TransportDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddTrasportiRow( _
+        Public Overloads Function AddTrasportiRow( _
                     ByVal IDAna As Long,  _
                     ByVal CodiceAnagrafica As String,  _
                     ByVal RagSocAnagrafica As String,  _
@@ -142,6 +142,7 @@ Partial Public Class TransportDataSet
             Me.columnContatore = MyBase.Columns("Contatore")
             Me.columnRifEst = MyBase.Columns("RifEst")
             Me.columnRifTrasp = MyBase.Columns("RifTrasp")
+            Me.columnID = MyBase.Columns("ID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -249,6 +250,8 @@ Partial Public Class TransportDataSet
             MyBase.Columns.Add(Me.columnRifEst)
             Me.columnRifTrasp = New Global.System.Data.DataColumn("RifTrasp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRifTrasp)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnContatore}, true))
             Me.columnCodiceAnagrafica.MaxLength = 50
             Me.columnRagSocAnagrafica.MaxLength = 100
