@@ -9,9 +9,9 @@ Partial Public Class frmMain
 
         Dim au As New AutoUpdate.AutoUpdate
         ' When this returns True the form closes before any table is filled, and nothing below
-        ' runs.
+        ' runs. The close is posted: under Mono a form closed while its Load runs breaks Show.
         If au.AutoUpdate("", RemotePath, RemoteIPPing) = True Then
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Return
         End If
 
@@ -518,6 +518,56 @@ Partial Public Class frmMain
         End If
     End Sub
 
+    Private Sub btnConsegna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsegna.Click
+        CambiaStatoSelezionati("Sei sicuro di consegnare i trasporti selezionati ?", "CONSEGNATA", "CONFERMATA")
+    End Sub
+
+    Private Sub btnSospendi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSospendi.Click
+        CambiaStatoSelezionati("Sei sicuro di sospendere i trasporti selezionati ?", "SOSPESA", "NUOVA", "CONFERMATA")
+    End Sub
+
+    ''' <summary>
+    ''' After the question, the checked transports whose state is one of statiDiPartenza move to
+    ''' nuovoStato; the others are left as they are. The checks are cleared and the table reloaded.
+    ''' </summary>
+    Private Sub CambiaStatoSelezionati(ByVal domanda As String, ByVal nuovoStato As String, ByVal ParamArray statiDiPartenza() As String)
+        If MsgBox(domanda, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Cursor = Cursors.WaitCursor
+            Try
+                Dim sAggiorna As New List(Of String)
+                For Each r In grdTrasporti.GetCheckedRows
+                    If Array.IndexOf(statiDiPartenza, r.Cells("Stato").Text) >= 0 Then
+                        sAggiorna.Add(r.Cells("Contatore").Value)
+                    End If
+                Next
+                grdTrasporti.UnCheckAllRecords()
+                For Each contatore In sAggiorna
+                    TrasportiTableAdapter.CambiaStato(nuovoStato, contatore)
+                Next
+                TransportDataSet.Trasporti.AcceptChanges()
+                TrasportiTableAdapter.Fill(TransportDataSet.Trasporti)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            Finally
+                Cursor = Cursors.Default
+            End Try
+        End If
+    End Sub
+
+    Private Sub btnAllega_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAllega.Click
+        Dim r As DataRowView = TrasportiBindingSource.Current
+        If r Is Nothing Then Return
+        Try
+            ' Each chosen file becomes a row of Allegati under the current transport (RifTrasp is its
+            ' Contatore); cancelling the dialog gives no file, and nothing is added.
+            For Each fl In ScegliFilesAllegati()
+                TransportDataSet.Allegati.AddAllegatiRow(CType(r.Row, TransportDataSet.TrasportiRow), fl)
+            Next
+            AllegatiTableAdapter.Update(TransportDataSet.Allegati)
+        Catch ex As Exception
+            frmMsgBox.MostraMessaggio(ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+        End Try
+    End Sub
 
 End Class
 End Namespace
