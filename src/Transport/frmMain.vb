@@ -27,6 +27,11 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Mono's Binding drops the formattingEnabled argument of its constructor; without it a
+        ' transport with no date throws on the date pickers instead of leaving them as they are.
+        For Each selettore In {DataBollaDateTimePicker, DataPrevistaDateTimePicker, DataConsegnaDateTimePicker}
+            selettore.DataBindings(0).FormattingEnabled = True
+        Next
     End Sub
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.

@@ -202,14 +202,18 @@ sealed class Session
             return;
         }
         var rows = new List<object[]>();
+        string[] declared = null;
         while (reader.Read())
         {
+            // Read on a row, the type of an expression column is its value's.
+            declared ??= Enumerable.Range(0, reader.FieldCount).Select(reader.GetDataTypeName).ToArray();
             var row = new object[reader.FieldCount];
             reader.GetValues(row);
             rows.Add(row);
         }
+        declared ??= Enumerable.Range(0, reader.FieldCount).Select(reader.GetDataTypeName).ToArray();
         var columns = new Column[reader.FieldCount];
-        for (int i = 0; i < columns.Length; i++) columns[i] = Column.For(reader.GetName(i), reader.GetDataTypeName(i), rows.Select(row => row[i]));
+        for (int i = 0; i < columns.Length; i++) columns[i] = Column.For(reader.GetName(i), declared[i], rows.Select(row => row[i]));
         reply.Byte(0x81); reply.UShort((ushort)columns.Length);
         foreach (var c in columns) c.WriteMetadata(reply);
         foreach (var row in rows)

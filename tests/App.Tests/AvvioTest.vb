@@ -50,7 +50,7 @@ Public Class AvvioTest
         For Each prova In {(frm.tabClienti, frm.grdClienti, "RagioneSociale", "Rossi Srl"),
                            (frm.tabPacchi, frm.grdPacchi, "Riferimento", "R7"),
                            (frm.tabAnomalie, frm.grdAnomalie, "TipoAnomalia", "Collo danneggiato")}
-            Tutti(frm.uiMainTab).OfType(Of Button)().First(Function(b) b.Text = prova.Item1.Text).PerformClick()
+            Scheda(frm.uiMainTab, prova.Item1.Text)
             Assert.That(frm.uiMainTab.SelectedIndex, Iz.EqualTo(prova.Item1.Index))
             Assert.That(prova.Item2.GetRows().Select(Function(r) r.Cells(prova.Item3).Text), Iz.EqualTo({prova.Item4}))
         Next

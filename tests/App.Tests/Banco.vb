@@ -79,6 +79,13 @@ Public Module Banco
     ''' <summary>Raises an input event (KeyDown, DoubleClick…) on the control as Windows Forms does.</summary>
     Public Sub Evento(ByVal controllo As Control, ByVal metodo As String, ByVal argomenti As EventArgs)
         GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controllo, {argomenti})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A click on the tab's header with that text.</summary>
+    Public Sub Scheda(ByVal schede As Control, ByVal testo As String)
+        Tutti(schede).OfType(Of Button)().First(Function(b) b.Text = testo).PerformClick()
+        Application.DoEvents()
     End Sub
 
     Public Sub Scrivi(ByVal casella As TextBox, ByVal testo As String)
