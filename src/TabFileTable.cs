@@ -137,11 +137,13 @@ public class TabFileTable
                 }
                 string[] nextValue = list.ToArray();
                 // A row with fewer values than titles is continued by the next line, so quoted
-                // text that breaks across lines is joined back into one record.
+                // text that breaks across lines is joined back into one record: the line's first
+                // value (up to the closing quote) ends the record's last one.
                 if (ln > 1 && values.Count > 0 && values.Last().Count < titles_.Count) // this is used because the file used to have multiple lines inside the quotes, like pu notes, do notes
                 {
                     List<string> v = values[values.Count - 1];
-                    v.AddRange(nextValue);
+                    v[v.Count - 1] += "\n" + nextValue[0].TrimEnd('"');
+                    v.AddRange(nextValue.Skip(1));
                     values[values.Count - 1] = v;
                 }
                 else

@@ -39,7 +39,7 @@ namespace UI
             try
             {
                 str = value as string;
-                if (format_.ContainFieldLabel("password", "SHA256") && str.StartsWith("--"))
+                if (format_.ContainFieldLabel(name, "SHA256") && str.StartsWith("--"))
                 {
                     str = str.Substring(2);
                     str = CommonUtils.Sha256Encode(str);
@@ -183,33 +183,37 @@ namespace UI
         private bool Insert(string query, int row, ref long id, ref string error)
         {
             error = "";
-            IDbConnection dbcon = DBUtils.OpenConnection;
-            IDbTransaction trans = DBUtils.BeginTransaction(dbcon);
-            try
+            // The connection is closed when done: one left open with its command keeps Mono from exiting.
+            using (IDbConnection dbcon = DBUtils.OpenConnection)
             {
-                IDbCommand dbcmd = dbcon.CreateCommand();
-                dbcmd.CommandText = query;
-                dbcmd.CommandType = CommandType.Text;
-                dbcmd.Transaction = trans;
-                long result = (long) dbcmd.ExecuteScalar();
-                if (result > 0)
+                IDbTransaction trans = DBUtils.BeginTransaction(dbcon);
+                try
                 {
-                    bool res = true;
-                    if (res)
+                    IDbCommand dbcmd = dbcon.CreateCommand();
+                    dbcmd.CommandText = query;
+                    dbcmd.CommandType = CommandType.Text;
+                    dbcmd.Transaction = trans;
+                    // Convert, as the ODBC driver may give the id as a Decimal (MariaDB's under Mono).
+                    long result = Convert.ToInt64(dbcmd.ExecuteScalar());
+                    if (result > 0)
                     {
-                        trans.Commit();
-                        id = result;
-                        return true;
+                        bool res = true;
+                        if (res)
+                        {
+                            trans.Commit();
+                            id = result;
+                            return true;
+                        }
                     }
                 }
+                catch (Exception ex)
+                {
+                    error = ex.Message;
+                }
+                trans.Rollback();
+                error = query + "\nerror: " + error;
+                return false;
             }
-            catch (Exception ex)
-            {
-                error = ex.Message;
-            }
-            trans.Rollback();
-            error = query + "\nerror: " + error;
-            return false;
         }
 
         protected DataGridView Grid
