@@ -311,6 +311,22 @@ namespace UI
             }
         }
 
+        // Mono's grid removes a row on the Delete key without raising UserDeletingRow: the key is
+        // taken here, so that the user is asked and the record deleted as with .NET's grid.
+        protected override bool ProcessCmdKey(ref Message msg, Keys keyData)
+        {
+            DataGridViewRow current = gvTable.CurrentRow;
+            if (keyData == Keys.Delete && msg.HWnd == gvTable.Handle && current != null && !current.IsNewRow)
+            {
+                var args = new DataGridViewRowCancelEventArgs(current);
+                gvTable_UserDeletingRow(gvTable, args);
+                if (!args.Cancel)
+                    gvTable.Rows.Remove(current);
+                return true;
+            }
+            return base.ProcessCmdKey(ref msg, keyData);
+        }
+
         private void gvTable_UserDeletingRow(object sender, DataGridViewRowCancelEventArgs e)
         {
             var id = e.Row.HeaderCell.Value;

@@ -1,7 +1,6 @@
 using System;
 using System.Data;
 using System.Linq;
-using System.Reflection;
 using System.Windows.Forms;
 using DataModel;
 using NUnit.Framework;
@@ -52,15 +51,12 @@ public class DictionaryFormTest
         grid.EndEdit();
     }
 
-    /// <summary>
-    /// The user deletes the row: the grid asks through UserDeletingRow (raised here as .NET's Delete
-    /// key raises it; Mono's grid removes the row without raising it).
-    /// </summary>
+    /// <summary>The user presses Delete on the row.</summary>
     void Cancella(int row)
     {
-        var args = new DataGridViewRowCancelEventArgs(grid.Rows[row]);
-        typeof(DataGridView).GetMethod("OnUserDeletingRow", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(grid, new object[] { args });
-        if (!args.Cancel) grid.Rows.RemoveAt(row);
+        grid.CurrentCell = grid.Rows[row].Cells["nome"];
+        var message = Message.Create(grid.Handle, 0x100, (IntPtr)Keys.Delete, IntPtr.Zero);
+        grid.PreProcessMessage(ref message);
     }
 
     [Test]
@@ -99,7 +95,9 @@ public class DictionaryFormTest
     {
         Assert.That(Dialoghi.Rispondendo(() => Cancella(0), "No").Single(), Is.EqualTo("Do you want delete record №1?"));
         Assert.That(Sql("SELECT COUNT(*) FROM utenti"), Is.EqualTo(2));
+        Assert.That(grid.Rows[0].HeaderCell.Value, Is.EqualTo("1"));
         Dialoghi.Rispondendo(() => Cancella(0), "Yes");
         Assert.That(Sql("SELECT COUNT(*) FROM utenti WHERE id = 1"), Is.EqualTo(0));
+        Assert.That(grid.Rows[0].HeaderCell.Value, Is.EqualTo("2"));
     }
 }
