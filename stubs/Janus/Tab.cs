@@ -58,7 +58,6 @@ namespace Janus.Windows.UI.Tab
 
         public UITabPageCollection TabPages { get; }
         public event EventHandler<TabCancelEventArgs> ChangingSelectedTab;
-        public event EventHandler SelectedTabChanged;
         public int FirstTabOffset { get; set; }
         public VisualStyleManager VisualStyleManager { get; set; }
 
@@ -75,7 +74,6 @@ namespace Janus.Windows.UI.Tab
             }
         }
 
-        public UITabPage SelectedTab => selectedIndex >= 0 && selectedIndex < TabPages.Count ? TabPages[selectedIndex] : null;
 
         /// <summary>A new page is shown only when no handler of ChangingSelectedTab cancels the change.</summary>
         public int SelectedIndex
@@ -89,7 +87,6 @@ namespace Janus.Windows.UI.Tab
                 if (args.Cancel) return;
                 selectedIndex = value;
                 for (int i = 0; i < TabPages.Count; i++) TabPages[i].Visible = i == value;
-                SelectedTabChanged?.Invoke(this, EventArgs.Empty);
             }
         }
 
