@@ -97,7 +97,8 @@ Partial Public Class frmMain
     End Function
 
     Private Sub btnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNuovo.Click
-        Me.TrasportiBindingSource.AddNew()
+        ' Mono's AddNew leaves Position on the row that was current; .NET moves it to the new row.
+        Me.TrasportiBindingSource.Position = Me.TrasportiBindingSource.IndexOf(Me.TrasportiBindingSource.AddNew())
         SetTextBoxEnable(uiTRNuovo, True)
         Dim r As DataRowView = TrasportiBindingSource.Current
         ' The new row gets its ID here from a new Guid, before anything is sent to the database.

@@ -24,19 +24,24 @@ Public Class TrasportiTest
 
     <Test>
     Public Sub NuovoPoiSalvaScriveIlTrasportoNelDatabase()
+        Dim b1 = Trasporto("B1", "NUOVA")
         frm = Apri()
+        Scegli(frm.grdTrasporti, "B1")
         Scheda(frm.uiTrasporti, "Trasporto")
         Dim testi = Rispondendo(Sub() frm.btnNuovo.PerformClick(), "OK")
         Assert.That(testi(0), Does.StartWith("Compila il nuovo trasporto"))
         Assert.That(frm.NumeroTextBox.ReadOnly, Iz.False)
+        Assert.That(frm.NumeroTextBox.Text & frm.RagSocMittenteTextBox.Text, Iz.Empty)
         Scrivi(frm.NumeroTextBox, "N100")
         Scrivi(frm.RagSocMittenteTextBox, "Bianchi Spa")
         Scrivi(frm.NoteDestinatarioTextBox, "Consegnare al mattino")
         testi = Rispondendo(Sub() frm.btnSalva.PerformClick(), "OK")
         Assert.That(testi, Iz.EqualTo({"Salvataggio completato!"}))
-        Dim riga = frm.TransportDataSet.Trasporti.Single()
+        Dim riga = frm.TransportDataSet.Trasporti.Single(Function(r) r.Contatore <> b1)
         Assert.That(Sql("SELECT RagSocMittente FROM Trasporti WHERE RifTrasp = 'N100' AND Contatore = @p0", riga.Contatore), Iz.EqualTo("Bianchi Spa"))
         Assert.That(Sql("SELECT NoteDestinatario FROM Trasporti WHERE Contatore = @p0", riga.Contatore), Iz.EqualTo("Consegnare al mattino"))
+        Assert.That(Sql("SELECT COUNT(*) FROM Trasporti WHERE Contatore = @p0 AND RifTrasp = 'B1' AND RagSocMittente = 'Mittente B1'", b1), Iz.EqualTo(1))
+        Assert.That(Sql("SELECT COUNT(*) FROM Trasporti"), Iz.EqualTo(2))
         Assert.That(frm.NumeroTextBox.ReadOnly, Iz.True)
     End Sub
 
