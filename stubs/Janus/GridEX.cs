@@ -1,12 +1,14 @@
 // Stand-in for the Janus Windows controls: Janus.Windows.GridEX, a grid bound to a BindingSource. Its
 // columns come from the layout string (one "Key|Caption" a line; the key Selezione is the row's check
-// box), a text box above it filters the rows, and a hierarchical grid shows the current row's child
-// rows (through the data set's relation) below it.
+// box; a line "Key=Value|Colour" is a format condition: a row whose column Key holds Value gets that back
+// colour, a name or #RRGGBB), a text box above it filters the rows, and a hierarchical grid shows the
+// current row's child rows (through the data set's relation) below it.
 using System;
 using System.Collections;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Data;
+using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 
@@ -68,6 +70,7 @@ namespace Janus.Windows.GridEX
         readonly DataGridView children = new DataGridView { Dock = DockStyle.Bottom, Height = 110, ReadOnly = true, AllowUserToAddRows = false, Visible = false };
         readonly TextBox filter = new TextBox { Dock = DockStyle.Top, Visible = false };
         readonly HashSet<DataRow> checkedRows = new HashSet<DataRow>();
+        readonly List<(string Key, string Value, Color Colour)> formatConditions = new List<(string, string, Color)>();
 
         public GridEX()
         {
@@ -77,6 +80,12 @@ namespace Janus.Windows.GridEX
             view.DoubleClick += (s, e) => OnDoubleClick(e);
             view.CellValueNeeded += (s, e) => { if (IsCheckColumn(e.ColumnIndex)) e.Value = IsChecked(RowAt(e.RowIndex)); };
             view.CellValuePushed += (s, e) => { if (IsCheckColumn(e.ColumnIndex)) SetChecked(RowAt(e.RowIndex), Equals(e.Value, true)); };
+            view.CellFormatting += (s, e) =>
+            {
+                var row = e.RowIndex < Source.Count ? (DataRowView)Source[e.RowIndex] : null;
+                foreach (var condition in formatConditions)
+                    if (row != null && Convert.ToString(row[condition.Key]) == condition.Value) e.CellStyle.BackColor = condition.Colour;
+            };
             view.CurrentCellDirtyStateChanged += (s, e) => { if (view.IsCurrentCellDirty) view.CommitEdit(DataGridViewDataErrorContexts.Commit); };
             filter.TextChanged += (s, e) => ApplyFilter();
         }
@@ -100,10 +109,17 @@ namespace Janus.Windows.GridEX
         {
             view.Columns.Clear();
             RootTable.Columns.Clear();
+            formatConditions.Clear();
             var lines = (DesignTimeLayout?.LayoutString ?? "").Split(new[] { '\r', '\n' }, StringSplitOptions.RemoveEmptyEntries);
             foreach (var line in lines)
             {
                 var parts = line.Split('|');
+                var condition = parts[0].Split('=');
+                if (condition.Length == 2)
+                {
+                    formatConditions.Add((condition[0], condition[1], ColorTranslator.FromHtml(parts[1])));
+                    continue;
+                }
                 DataGridViewColumn column = parts[0] == CheckKey
                     ? (DataGridViewColumn)new DataGridViewCheckBoxColumn()
                     : new DataGridViewTextBoxColumn { DataPropertyName = parts[0], ReadOnly = AllowEdit == InheritableBoolean.False };

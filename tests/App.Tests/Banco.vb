@@ -71,6 +71,16 @@ Public Module Banco
         Vista(griglia).CurrentCell = Riga(griglia, rifTrasp).Cells("RifTrasp")
     End Sub
 
+    ''' <summary>The colour that the row shows the user (drawn as on screen) beside its Numero.</summary>
+    Public Function Colore(ByVal griglia As Control, ByVal rifTrasp As String) As Integer
+        Dim cella = Riga(griglia, rifTrasp).Cells("RifTrasp")
+        Dim bordi = Vista(griglia).GetCellDisplayRectangle(cella.ColumnIndex, cella.RowIndex, False)
+        Using immagine As New Bitmap(Vista(griglia).Width, Vista(griglia).Height)
+            Vista(griglia).DrawToBitmap(immagine, New Rectangle(Point.Empty, immagine.Size))
+            Return immagine.GetPixel(bordi.Right - 3, bordi.Top + 3).ToArgb()
+        End Using
+    End Function
+
     ''' <summary>A click on the row's check box.</summary>
     Public Sub Spunta(ByVal griglia As Control, ByVal rifTrasp As String)
         Riga(griglia, rifTrasp).Cells("Selezione").Value = True

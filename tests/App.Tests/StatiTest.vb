@@ -53,6 +53,7 @@ Public Class StatiTest
     Public Sub ConfermaCambiaSoloITrasportiNuoviOSospesiSpuntati()
         Assert.That(Segna(Function(f) f.btnConferma, {"NUOVA", "SOSPESA", "CONSEGNATA", "NUOVA"}, {"0", "1", "2"}),
                     Iz.EqualTo({"CONFERMATA", "CONFERMATA", "CONSEGNATA", "NUOVA"}))
+        Assert.That({Colore(frm.grdTrasporti, "T1"), Colore(frm.grdTrasporti, "T3")}, Iz.EqualTo({frm.Label2.BackColor.ToArgb(), frm.Label1.BackColor.ToArgb()}))
     End Sub
 
     <Test>
