@@ -19,6 +19,7 @@ public class ErrorGroup
     {
         get 
         {
+            init();
             var all = new DBItem<Trip>.List_t();
             all.AddRange(types_[Trip.ErrorGroupType.All].Trips);
             return all;
@@ -26,19 +27,20 @@ public class ErrorGroup
     }
 
     /// <summary>
-    /// Every group is scanned including All, so while All is checked each trip appears once from
-    /// All and again from its own group.
+    /// While All is checked its trips are the list, each once; otherwise the trips of the checked
+    /// groups.
     /// </summary>
     static public DBItem<Trip>.List_t ActiveList
     {
         get
         {
+            init();
             var result = new DBItem<Trip>.List_t();
             var all = types_[Trip.ErrorGroupType.All];
             bool b = all.Checked;
             foreach (var eg in AllGroups)
             {
-                if (eg.Checked) result.AddRange(eg.Trips);
+                if (eg.Checked && (!b || eg == all)) result.AddRange(eg.Trips);
             }
             return result;
         }

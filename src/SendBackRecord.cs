@@ -29,28 +29,25 @@ public class SendBackRecord : DBItem<SendBackRecord>
     }
 
     /// <summary>
-    /// Only writes when Id is 0; a record that already has an Id returns false without touching the
-    /// database.
+    /// Writes through an upsert on member, date and leg, so a record that was loaded, and has an
+    /// Id, is written over its own row.
     /// </summary>
     public override bool DBCreate(IDbConnection conn, IDbTransaction tran, ref string err)
     {
         bool ok = false;
-        if(Id == 0)
-        {
-            string flds = "id";
-            if(externalFields.Length > 0) flds += ","+string.Join(",", externalFields);
-            // Relies on a unique key in sendbacks so that resending the same member, date and leg
-            // overwrites reason and other instead of adding a row.
-            string sql = "insert into sendbacks(member,date,leg,reason,other) values(@member,@date,@leg,@reason,@other) "+
-                                               "on duplicate key update reason=@reason,other=@other; ";
-            IDbCommand cmd = DB.Command(sql, conn, tran, "member", Member, "date", Date, "leg", Leg, "reason", Reason, "other", Other);
-            ok = DB.ExecuteOnRow(cmd, ref err);
-        }
+        string flds = "id";
+        if(externalFields.Length > 0) flds += ","+string.Join(",", externalFields);
+        // Relies on a unique key in sendbacks so that resending the same member, date and leg
+        // overwrites reason and other instead of adding a row.
+        string sql = "insert into sendbacks(member,date,leg,reason,other) values(@member,@date,@leg,@reason,@other) "+
+                                           "on duplicate key update reason=@reason,other=@other; ";
+        IDbCommand cmd = DB.Command(sql, conn, tran, "member", Member, "date", Date, "leg", Leg, "reason", Reason, "other", Other);
+        ok = DB.ExecuteOnRow(cmd, ref err);
         return ok;
     }
 
     /// <summary>
-    /// Update goes through the same upsert, so it inherits the Id check in DBCreate.
+    /// Update goes through the same upsert.
     /// </summary>
     public override bool DBUpdate(IDbConnection conn, IDbTransaction tran, ref string err)
     {

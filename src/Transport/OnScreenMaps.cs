@@ -92,17 +92,20 @@ namespace Transport
             CombineKey = "client_" + office.Id.ToString();
         }
 
+        // One font serves every client marker: a new one on each draw was never disposed.
+        private static Font font = new Font("Arial", 8);
+
         /// <summary>
         /// A new style is built on each access, so a change to an office's colour shows up on the
         /// next draw.
         /// </summary>
         DrawCircle style
         {
-            get { return new DrawCircle(10, OfficeMapPoint.OfficeColor(office_), 6, 1, Color.White, new Font("Arial", 8), Color.White); }
+            get { return new DrawCircle(10, OfficeMapPoint.OfficeColor(office_), 6, 1, Color.White, font, Color.White); }
         }
         DrawCircle styleSelected
         {
-            get { return new DrawCircle(10, Color.Pink, 6, 1, OfficeMapPoint.OfficeColor(office_), new Font("Arial", 8), OfficeMapPoint.OfficeColor(office_)).
+            get { return new DrawCircle(10, Color.Pink, 6, 1, OfficeMapPoint.OfficeColor(office_), font, OfficeMapPoint.OfficeColor(office_)).
                      AddBorder(10, OfficeMapPoint.OfficeColor(office_), 1); }
         }
 
@@ -131,9 +134,7 @@ namespace Transport
             if (selected)
                 s = styleSelected;
             s.Draw(gr, sq.Center, items.Length.ToString());
-            // This passes only this item, while the driver marker passes the whole merged array to
-            // DrawedAt.
-            map.DrawedAt(this, sq.Center);
+            map.DrawedAt(items, sq.Center);
         }
         public override string GroupTitle
         {

@@ -255,13 +255,16 @@ namespace Transport
                 }
             }
 
+            // One font serves every marker: a new one on each draw was never disposed.
+            private static System.Drawing.Font font = new System.Drawing.Font("Arial", 8);
+
             DrawCircle style(float scale)
             {
                 return new DrawCircle(10 * scale,
                         HideDistributed ? System.Drawing.Color.Gray : OfficeMapPoint.OfficeColor(point_.Office),
                         8 * scale, scale,
                         System.Drawing.Color.White,
-                        new System.Drawing.Font("Arial", 8),
+                        font,
                         System.Drawing.Color.White
                     );
             }
@@ -272,7 +275,7 @@ namespace Transport
                         HideDistributed ? System.Drawing.Color.Gray : System.Drawing.Color.Pink,
                         8 * scale, scale,
                         OfficeMapPoint.OfficeColor(point_.Office),
-                        new System.Drawing.Font("Arial", 8),
+                        font,
                         OfficeMapPoint.OfficeColor(point_.Office)
                     ).AddBorder(10, OfficeMapPoint.OfficeColor(point_.Office), 1);
             }
@@ -362,7 +365,8 @@ namespace Transport
                     double x = center.X + 25 * map.ItemScale * Math.Cos(start + i * angle);
                     double y = center.Y + 25 * map.ItemScale * Math.Sin(start + i * angle);
                     dc.Draw(gr, new System.Drawing.PointF((float)x, (float)y), hv.RealTripsCount.ToString());
-                    gr.DrawLine(new System.Drawing.Pen(dc.fillColor, dc.border.Width * map.ItemScale), center, new System.Drawing.PointF((float)x, (float)y));
+                    using (var pen = new System.Drawing.Pen(dc.fillColor, dc.border.Width * map.ItemScale))
+                        gr.DrawLine(pen, center, new System.Drawing.PointF((float)x, (float)y));
                 }
             }
 
