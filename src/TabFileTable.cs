@@ -79,16 +79,18 @@ public class TabFileTable
         {
             for(int ln=1; ln<lines.Length; ln++)
             {
-                // Trimming outer quotes and commas removes the opening quote of a quoted first
-                // field and the closing quote of a quoted last field.
-                string row = lines[ln].Trim(new char[]{' ', '"', ','});
+                // Trimming the closing quote of a quoted last field; the commas stay, as each one
+                // ends a value, the empty ones at the end of the line too.
+                string row = lines[ln].Trim(' ').TrimEnd('"');
                 if (row.Length == 0) continue;
-                int i = 0;
-                string sep = "";// the first new column doesn't begin with a sep
+                // A quoted first field is read as any quoted field, from after its opening quote.
+                int i = row.StartsWith("\"") ? 1 : 0;
+                string sep = i == 1 ? ",\"" : "";// the first new column doesn't begin with a sep
                 List<string> list = new List<string>();
 
-                // Loop ends when i becomes -1 (no separator left) or runs past the row end.
-                while (i < row.Length && i >= 0)
+                // Loop ends when i becomes -1 (no separator left); a row that ends in a separator
+                // reads one more, empty, value at its end.
+                while (i <= row.Length && i >= 0)
                 {
                     string val = "";
                     int start = 0;

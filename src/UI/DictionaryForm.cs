@@ -33,7 +33,8 @@ namespace UI
             Text = format.Title;
         }
 
-        private string Sha256Encode( object value, string name )
+        // A value that is not text (a number, a date, null) is written as it is.
+        private object Sha256Encode( object value, string name )
         {
             string str = "";
             try
@@ -47,7 +48,7 @@ namespace UI
             }
             catch( Exception )
             {}
-            return str;
+            return str ?? value;
         }
 
         public virtual void MakeColumns( IDataReader r, DataModel.TableFormat format )

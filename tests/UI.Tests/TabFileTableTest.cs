@@ -11,7 +11,7 @@ public class TabFileTableTest
         var lines = new[]
         {
             Header,
-            "ACME,Active,\"Doe, John\",M1,40,A,08:00,\"1 Main St, Springfield\",555,\"ring twice",
+            "\"ACME, Inc\",Active,\"Doe, John\",M1,40,A,08:00,\"1 Main St, Springfield\",555,\"ring twice",
             "then wait\",09:00,2 Oak Ave,556,,T100,L1,Ambulatory,0,0,0,0,0,12.5",
             "ACME,Active,Roe,M2,33,A,10:00,3 Elm,557,,11:00,4 Pine,558,,T101,L2,Wheelchair,1,0,0,0,0,",
         };
@@ -19,6 +19,8 @@ public class TabFileTableTest
         Assert.That(trips.CheckCSV(string.Join("\n", lines)), Is.True);
         trips.LoadCSV(lines);
         Assert.That(trips.RowCount, Is.EqualTo(2));
+        Assert.That(trips.Get(0, "Client"), Is.EqualTo("ACME, Inc"));
+        Assert.That(trips.Get(0, "Status"), Is.EqualTo("Active"));
         Assert.That(trips.Get(0, "Member Name"), Is.EqualTo("Doe, John"));
         Assert.That(trips.Get(0, "Pickup Address"), Is.EqualTo("1 Main St, Springfield"));
         Assert.That(trips.Get(0, "PU Notes"), Is.EqualTo("ring twice\nthen wait"));
@@ -28,12 +30,15 @@ public class TabFileTableTest
     }
 
     [Test]
-    public void UnaRigaCortaFinisceConUnValoreVuotoEFuoriDalleRigheNulla()
+    public void ICampiVuotiInFondoRestanoNellaLoroRigaEFuoriDalleRigheNulla()
     {
         var trips = new TabFileTable();
-        trips.LoadCSV(new[] { Header, "ACME,Active,Roe,M2,33,A,10:00,3 Elm,557,,11:00,4 Pine,558,,T101,L2,Wheelchair,1,0,0,0,0," });
-        Assert.That(trips.Get(0, 22), Is.EqualTo(""));
-        Assert.That(trips.Get(1, 0), Is.Null);
+        trips.LoadCSV(new[] { Header, "ACME,Active,Roe,M2,33,A,10:00,3 Elm,557,,11:00,4 Pine,558,,T101,L2,Wheelchair,1,0,0,0,,",
+            "ACME,Active,Poe,M3,50,A,12:00,5 Ash,559,,13:00,6 Fir,560,,T102,L3,Ambulatory,0,0,0,0,0,3" });
+        Assert.That(trips.RowCount, Is.EqualTo(2));
+        Assert.That(trips.Get(0, 21) + trips.Get(0, 22), Is.EqualTo(""));
+        Assert.That(trips.Get(1, "Trip ID"), Is.EqualTo("T102"));
+        Assert.That(trips.Get(2, 0), Is.Null);
         Assert.That(trips.CheckCSV("Client,Status,Name"), Is.False);
     }
 }
