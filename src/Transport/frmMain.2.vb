@@ -130,12 +130,18 @@ Partial Public Class frmMain
 
     Private Sub btnCancella_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancella.Click
         If frmMsgBox.MostraMessaggio("Sei sicuro di cancellare il trasporto?", frmMsgBox.tipoFinestra.SiNo, frmMsgBox.defaultposition.No) Then
+            Dim r As DataRowView = TrasportiBindingSource.Current
             TrasportiBindingSource.RemoveCurrent()
-            TrasportiTableAdapter.Update(TransportDataSet.Trasporti)
-            ' AcceptChanges here applies to every table of the data set, not only Trasporti. The
-            ' Update call sits outside any Try, so its errors reach the caller.
-            TransportDataSet.AcceptChanges()
-            SetTextBoxEnable(uiTRNuovo, False)
+            Try
+                TrasportiTableAdapter.Update(TransportDataSet.Trasporti)
+                ' AcceptChanges here applies to every table of the data set, not only Trasporti.
+                TransportDataSet.AcceptChanges()
+                SetTextBoxEnable(uiTRNuovo, False)
+            Catch ex As Exception
+                ' A delete that the database refuses is undone here, so it doesn't stay pending.
+                r.Row.RejectChanges()
+                frmMsgBox.MostraMessaggio(ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+            End Try
         End If
     End Sub
 
@@ -349,16 +355,19 @@ Partial Public Class frmMain
 
 
             dbCn.Open()
+            ' The file's rows go in one transaction, committed after its last line: a line that
+            ' fails leaves it uncommitted, and closing the connection rolls it back.
+            dbCommand.Transaction = dbCn.BeginTransaction()
 
             ' Every line of the file becomes one row, the first included, with no header skipped.
             ' A line must split into at least 50 tab-separated fields (indexes 0 to 49); a shorter
-            ' or empty line throws here and ends the import at that line.
+            ' or empty line throws here and ends the import with no row of the file inserted.
             For Each line In allrows
                 Dim vrs = line.Split(vbTab.ToCharArray)
 
                 ' Values are passed as text and converted to the parameter types when the command
-                ' runs. A field that does not convert to BigInt or SmallDateTime stops the import
-                ' at that line, as above.
+                ' runs. A field that does not convert to BigInt or SmallDateTime stops the import,
+                ' as above.
                 dbCommand.Parameters("@RifEst").Value = vrs(0)
                 dbCommand.Parameters("@RifTrasp").Value = vrs(1)
                 dbCommand.Parameters("@IDAna").Value = vrs(2)
@@ -411,12 +420,10 @@ Partial Public Class frmMain
                 dbCommand.Parameters("@OperatoreConsegna").Value = vrs(48)
                 dbCommand.Parameters("@Direttrice").Value = vrs(49)
 
-                ' Each row is inserted on its own, with no transaction. If a later line fails, the
-                ' rows already inserted stay in the table, but the grid is not refilled because
-                ' the Fill below is skipped.
                 dbCommand.ExecuteNonQuery()
                 PBImport.PerformStep()
             Next
+            dbCommand.Transaction.Commit()
             ' The reload happens only after every line has been inserted, so the grid shows the
             ' imported rows with their database values.
             Me.TrasportiTableAdapter.Fill(Me.TransportDataSet.Trasporti)
@@ -566,6 +573,8 @@ Partial Public Class frmMain
             Next
             AllegatiTableAdapter.Update(TransportDataSet.Allegati)
         Catch ex As Exception
+            ' Attachments that the database refuses are undone here, so they don't stay pending.
+            TransportDataSet.Allegati.RejectChanges()
             frmMsgBox.MostraMessaggio(ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
         End Try
     End Sub

@@ -1,5 +1,6 @@
 // Part of the SQL Server stand-in: one TDS 7.4 connection. PRELOGIN (no encryption), LOGIN7 (any
-// login is accepted), SQL batches and sp_executesql RPCs, answered with the tokens SqlClient reads.
+// login is accepted), SQL batches, sp_executesql RPCs and a SqlTransaction's requests, answered
+// with the tokens SqlClient reads.
 using System.Globalization;
 using System.Net.Sockets;
 using System.Text;
@@ -9,7 +10,7 @@ namespace SqlServerStandIn;
 
 sealed class Session
 {
-    const byte Batch = 0x01, Rpc = 0x03, Attention = 0x06, Login7 = 0x10, PreLogin = 0x12, Reply = 0x04;
+    const byte Batch = 0x01, Rpc = 0x03, Attention = 0x06, TransactionManager = 0x0E, Login7 = 0x10, PreLogin = 0x12, Reply = 0x04;
     const ushort DoneMore = 0x1, DoneError = 0x2, DoneCount = 0x10, DoneAttention = 0x20;
     const int PacketSize = 4096;
     static readonly DateTime Epoch = new(1900, 1, 1);
@@ -43,6 +44,7 @@ sealed class Session
                         case Login7: LoginReply(reply); break;
                         case Batch: Execute(reply, Encoding.Unicode.GetString(data, HeadersLength(data), data.Length - HeadersLength(data)), new(), false); break;
                         case Rpc: ExecuteRpc(reply, data); break;
+                        case TransactionManager: Transaction(reply, data); break;
                         case Attention: reply.Done(0xFD, DoneAttention, 0, 0); break;
                         default: reply.Error($"The SQL Server stand-in does not handle TDS message type 0x{type:X2}."); reply.Done(0xFD, DoneError, 0, 0); break;
                     }
@@ -155,6 +157,33 @@ sealed class Session
         parameters.Remove("@stmt");
         parameters.Remove("@params");
         Execute(reply, sql, parameters, true);
+    }
+
+    /// <summary>A SqlTransaction's begin, commit or rollback, on the session's SQLite connection.</summary>
+    void Transaction(Tokens reply, byte[] data)
+    {
+        ushort request = BitConverter.ToUInt16(data, HeadersLength(data));
+        string sql = request switch { 5 => "BEGIN", 7 => "COMMIT", 8 => "ROLLBACK", _ => null };
+        var descriptor = BitConverter.GetBytes(1L);
+        try
+        {
+            if (sql == null) throw new NotSupportedException($"The SQL Server stand-in does not handle transaction request {request}.");
+            lock (database.Gate)
+            {
+                using var command = connection.CreateCommand();
+                command.CommandText = sql;
+                command.ExecuteNonQuery();
+            }
+        }
+        catch (Exception e) when (e is SqliteException || e is NotSupportedException)
+        {
+            reply.Error(e.Message);
+            reply.Done(0xFD, DoneError, 0, 0);
+            return;
+        }
+        if (request == 5) reply.EnvChange(8, descriptor, Array.Empty<byte>());
+        else reply.EnvChange(request == 7 ? (byte)9 : (byte)10, Array.Empty<byte>(), descriptor);
+        reply.Done(0xFD, 0, 0, 0);
     }
 
     void Execute(Tokens reply, string sql, Dictionary<string, object> parameters, bool inProcedure)
@@ -402,6 +431,12 @@ sealed class Tokens
     {
         Byte(0xE3); UShort((ushort)(3 + 2 * (value.Length + old.Length)));
         Byte(type); BVarChar(value); BVarChar(old);
+    }
+
+    public void EnvChange(byte type, byte[] value, byte[] old)
+    {
+        Byte(0xE3); UShort((ushort)(3 + value.Length + old.Length));
+        Byte(type); Byte((byte)value.Length); Bytes(value); Byte((byte)old.Length); Bytes(old);
     }
 
     public void Done(byte token, ushort status, ushort kind, long count)

@@ -87,6 +87,21 @@ Public Class TrasportiTest
     End Sub
 
     <Test>
+    Public Sub CancellaRifiutataDalDatabaseLasciaIlTrasportoENonBloccaLeSchede()
+        Dim b1 = Trasporto("B1", "NUOVA")
+        frm = Apri()
+        Sql("UPDATE Trasporti SET RagSocMittente = 'Cambiato altrove' WHERE Contatore = @p0", b1)
+        Scheda(frm.uiTrasporti, "Trasporto")
+        Dim testi = Rispondendo(Sub() frm.btnCancella.PerformClick(), "Sì", "OK")
+        Assert.That(testi(1), Does.Contain("Concurrency violation"))
+        Assert.That(Sql("SELECT COUNT(*) FROM Trasporti"), Iz.EqualTo(1))
+        Assert.That(frm.TransportDataSet.HasChanges(), Iz.False)
+        Assert.That(frm.NumeroTextBox.Text, Iz.EqualTo("B1"))
+        Assert.That(Rispondendo(Sub() Scheda(frm.uiTrasporti, "Storico")), Iz.Empty)
+        Assert.That(frm.uiTrasporti.SelectedIndex, Iz.EqualTo(frm.uiTRStorico.Index))
+    End Sub
+
+    <Test>
     Public Sub DatiNonSalvatiBloccanoIlCambioDiScheda()
         frm = Apri()
         Scheda(frm.uiTrasporti, "Trasporto")
@@ -110,13 +125,17 @@ Public Class TrasportiTest
     End Sub
 
     <Test>
-    Public Sub UnaRigaSbagliataFermaIlFileETieneLeRighePrima()
+    Public Sub UnaRigaSbagliataFermaIlFileSenzaInserirneNessunaRiga()
+        Trasporto("B1", "NUOVA")
         frm = Apri()
         Dim file = FileInv(Riga("I1", "7", "2026-12-01"), Riga("I2", "non un numero", "2026-12-02"), Riga("I3", "9", "2026-12-03"))
         Dim testi = Rispondendo(Sub() frm.btnImportFile.PerformClick(), {file}, "OK")
         Assert.That(testi(1), Does.StartWith("File non corretto. "))
-        Assert.That(Sql("SELECT COUNT(*) FROM Trasporti WHERE RifTrasp = 'I1'"), Iz.EqualTo(1))
         Assert.That(Sql("SELECT COUNT(*) FROM Trasporti"), Iz.EqualTo(1))
+        file = FileInv(Riga("I1", "7", "2026-12-01"), Riga("I2", "8", "2026-12-02"), Riga("I3", "9", "2026-12-03"))
+        Rispondendo(Sub() frm.btnImportFile.PerformClick(), {file}, "OK")
+        Assert.That(frm.grdTrasporti.GetRows().Select(Function(r) r.Cells("RifTrasp").Text), Iz.EquivalentTo({"B1", "I1", "I2", "I3"}))
+        Assert.That(Sql("SELECT COUNT(*) FROM Trasporti"), Iz.EqualTo(4))
     End Sub
 
     ''' <summary>One line of an .inv file: 50 tab-separated fields, IDs numbers and dates in the date fields.</summary>
