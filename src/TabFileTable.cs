@@ -79,8 +79,8 @@ public class TabFileTable
         {
             for(int ln=1; ln<lines.Length; ln++)
             {
-                // Trimming the closing quote of a quoted last field; the commas stay, as each one
-                // ends a value, the empty ones at the end of the line too.
+                // Only the closing quote of a quoted last field is trimmed. The commas stay, as each
+                // one ends a value, the empty values at the end of the line too.
                 string row = lines[ln].Trim(' ').TrimEnd('"');
                 if (row.Length == 0) continue;
                 // A quoted first field is read as any quoted field, from after its opening quote.
