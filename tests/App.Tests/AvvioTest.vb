@@ -1,7 +1,7 @@
 Imports System.Net
 Imports System.Threading
 
-''' <summary>J1: the start, with and without an update ready; J13: the Clienti, Pacchi and Anomalie tabs.</summary>
+''' <summary>The start, with and without an update ready; the Clienti, Pacchi and Anomalie tabs.</summary>
 Public Class AvvioTest
     Inherits ProvaForm
 

@@ -1,4 +1,4 @@
-''' <summary>J8 to J12: the barcode reader, Conferma, Consegna, Sospendi on the checked rows, Allega File.</summary>
+''' <summary>The barcode reader, Conferma, Consegna, Sospendi on the checked rows, Allega File.</summary>
 Public Class StatiTest
     Inherits ProvaForm
 

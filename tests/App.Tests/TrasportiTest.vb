@@ -1,4 +1,4 @@
-''' <summary>J2 to J7: the history grid, a new and an edited transport, deleting, the guard on tabs, the import.</summary>
+''' <summary>The history grid, a new and an edited transport, deleting, the guard on tabs, the import.</summary>
 Public Class TrasportiTest
     Inherits ProvaForm
 
