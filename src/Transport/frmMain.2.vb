@@ -58,19 +58,19 @@ Partial Public Class frmMain
 
     Private Sub InitGridEX(ByVal grd As Janus.Windows.GridEX.GridEX)
         grd.FilterMode = Janus.Windows.GridEX.FilterMode.Automatic
-        For Each veschCol As Janus.Windows.GridEX.GridEXColumn In grd.RootTable.Columns
+        For Each colonna As Janus.Windows.GridEX.GridEXColumn In grd.RootTable.Columns
             ' Keys are compared in upper case, so "Id", "id" and "ID" are all hidden.
-            If veschCol.Key.ToUpper = "ID" Then
-                veschCol.Visible = False
-            ElseIf veschCol.Key.ToUpper = "STATO" Then
-                veschCol.Visible = False
-            ElseIf veschCol.Key.ToUpper = "SELEZIONE" Then
-                veschCol.Selectable = True
-                veschCol.SelectableCells = CType(31, Janus.Windows.GridEX.SelectableCells)
+            If colonna.Key.ToUpper = "ID" Then
+                colonna.Visible = False
+            ElseIf colonna.Key.ToUpper = "STATO" Then
+                colonna.Visible = False
+            ElseIf colonna.Key.ToUpper = "SELEZIONE" Then
+                colonna.Selectable = True
+                colonna.SelectableCells = Janus.Windows.GridEX.SelectableCells.AllCells
             Else
-                veschCol.Selectable = True
-                veschCol.SelectableCells = CType(4, Janus.Windows.GridEX.SelectableCells)
-                veschCol.AutoSize()
+                colonna.Selectable = True
+                colonna.SelectableCells = CType(4, Janus.Windows.GridEX.SelectableCells)
+                colonna.AutoSize()
             End If
         Next
     End Sub
@@ -282,7 +282,6 @@ Partial Public Class frmMain
     End Function
 
     Private Function caricaRigheFileTrasporti(fl As String) As Boolean
-        Dim a As Boolean
         Dim dbContext As DBTrasportiDataContext = New DBTrasportiDataContext
 
         Dim dbCn As SqlConnection = New SqlConnection(My.Settings.TransportConnectionString)
@@ -428,11 +427,11 @@ Partial Public Class frmMain
             ' imported rows with their database values.
             Me.TrasportiTableAdapter.Fill(Me.TransportDataSet.Trasporti)
             frmMsgBox.MostraMessaggio("Importazione terminata con successo!", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
-            Return a
+            Return False
         Catch ex As Exception
             Cursor = Cursors.Default
             frmMsgBox.MostraMessaggio("File non corretto. " & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
-            Return a
+            Return False
         Finally
             ' The connection is closed and the progress bar hidden whether the import finished or
             ' stopped on an error.
@@ -452,25 +451,25 @@ Partial Public Class frmMain
                 ' down is never reached.
                 If r.Cells("RifTrasp").Text.ToUpper = sBarCode.ToUpper Then
                     trovato = True
-                    Dim dStato As String = r.Cells("Stato").Value
+                    Dim sStato As String = r.Cells("Stato").Value
                     Dim sContatore As String = r.Cells("Contatore").Value
 
                     ' NUOVA and SOSPESA go to CONFERMATA, CONFERMATA goes to CONSEGNATA, and
                     ' CONSEGNATA only shows a message. Any other state does nothing but still
                     ' counts as found.
-                    If dStato = "NUOVA" Then
+                    If sStato = "NUOVA" Then
                         If MsgBox("Vuoi confermare il trasporto ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                             TrasportiTableAdapter.CambiaStato("CONFERMATA", sContatore)
                         End If
-                    ElseIf dStato = "CONFERMATA" Then
+                    ElseIf sStato = "CONFERMATA" Then
                         If MsgBox("Vuoi consegnare il trasporto ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                             TrasportiTableAdapter.CambiaStato("CONSEGNATA", sContatore)
                         End If
-                    ElseIf dStato = "SOSPESA" Then
+                    ElseIf sStato = "SOSPESA" Then
                         If MsgBox("Vuoi confermare il trasporto ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                             TrasportiTableAdapter.CambiaStato("CONFERMATA", sContatore)
                         End If
-                    ElseIf dStato = "CONSEGNATA" Then
+                    ElseIf sStato = "CONSEGNATA" Then
                         MsgBox("La bolla risulta gia consegnata.")
                     End If
                     Exit For
