@@ -24,7 +24,6 @@ public class TabFileTable
 
     public string Get(int row, int column)
     {
-        string val = null;
         if (row >= 0 && row < values.Count)
         {
             if (column >= 0 && column < titles_.Count)
@@ -37,7 +36,7 @@ public class TabFileTable
             }
         }
         // Null means the row or column is out of range.
-        return val;
+        return null;
     }
     #endregion
 

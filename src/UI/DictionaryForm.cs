@@ -198,13 +198,9 @@ namespace UI
                     long result = Convert.ToInt64(dbcmd.ExecuteScalar());
                     if (result > 0)
                     {
-                        bool res = true;
-                        if (res)
-                        {
-                            trans.Commit();
-                            id = result;
-                            return true;
-                        }
+                        trans.Commit();
+                        id = result;
+                        return true;
                     }
                 }
                 catch (Exception ex)
