@@ -13,9 +13,9 @@ public class CancelReason : DBItem<CancelReason>
 
     static public CancelReason Get(uint id)
     {
-        foreach (var sr in items_)
+        foreach (var cr in items_)
         {
-            if (sr.Id == id) return sr;
+            if (cr.Id == id) return cr;
         }
         return null;
     }

@@ -37,10 +37,10 @@ public class ErrorGroup
             init();
             var result = new DBItem<Trip>.List_t();
             var all = types_[Trip.ErrorGroupType.All];
-            bool b = all.Checked;
+            bool allChecked = all.Checked;
             foreach (var eg in AllGroups)
             {
-                if (eg.Checked && (!b || eg == all)) result.AddRange(eg.Trips);
+                if (eg.Checked && (!allChecked || eg == all)) result.AddRange(eg.Trips);
             }
             return result;
         }
@@ -90,45 +90,45 @@ public class ErrorGroup
         if (types_ == null)
         {
             types_ = new Dictionary<Trip.ErrorGroupType, ErrorGroup>();
-            var l = new List<ErrorGroup>();
+            var groups = new List<ErrorGroup>();
             adhNoClient_ = new Dictionary<uint, ErrorGroup>();
             adhNoConfirmation_ = new Dictionary<uint, ErrorGroup>();
 
-            var ll = new List<ErrorGroup>();
-            ll.Add(new ErrorGroup(Trip.ErrorGroupType.All));
-            ll.Add(new ErrorGroup(Trip.ErrorGroupType.SavedOk));
-            ll.Add(new ErrorGroup(Trip.ErrorGroupType.SavedNoConfirmation));
+            var typeGroups = new List<ErrorGroup>();
+            typeGroups.Add(new ErrorGroup(Trip.ErrorGroupType.All));
+            typeGroups.Add(new ErrorGroup(Trip.ErrorGroupType.SavedOk));
+            typeGroups.Add(new ErrorGroup(Trip.ErrorGroupType.SavedNoConfirmation));
             foreach (var o in Office.Offices.Values)
             {
                 if (Office.IsADH(o.Id))
                 {
-                    ErrorGroup v = new ErrorGroup(Trip.ErrorGroupType.ADHNoClient, o.Id);
-                    adhNoClient_.Add(o.Id, v);
+                    ErrorGroup adhGroup = new ErrorGroup(Trip.ErrorGroupType.ADHNoClient, o.Id);
+                    adhNoClient_.Add(o.Id, adhGroup);
 
-                    v = new ErrorGroup(Trip.ErrorGroupType.ADHNoConfirmation, o.Id);
-                    adhNoConfirmation_.Add(o.Id, v);
+                    adhGroup = new ErrorGroup(Trip.ErrorGroupType.ADHNoConfirmation, o.Id);
+                    adhNoConfirmation_.Add(o.Id, adhGroup);
                 }
             }
             // The ADH groups go only into the flat list, not into types_, because they are keyed
             // by office in their own dictionaries.
-            ll.Add(new ErrorGroup(Trip.ErrorGroupType.ManifestNoClient));
-            ll.Add(new ErrorGroup(Trip.ErrorGroupType.ManifestWrongAddress));
-            l.AddRange(ll);
-            l.AddRange(adhNoClient_.Values);
-            l.AddRange(adhNoConfirmation_.Values);
+            typeGroups.Add(new ErrorGroup(Trip.ErrorGroupType.ManifestNoClient));
+            typeGroups.Add(new ErrorGroup(Trip.ErrorGroupType.ManifestWrongAddress));
+            groups.AddRange(typeGroups);
+            groups.AddRange(adhNoClient_.Values);
+            groups.AddRange(adhNoConfirmation_.Values);
 
             // Other is added last so it comes after the per-office groups in AllGroups.
             var other = new ErrorGroup(Trip.ErrorGroupType.Other);
-            ll.Add(other);
-            l.Add(other);
+            typeGroups.Add(other);
+            groups.Add(other);
 
             // Only the non-office groups are indexed by type; looking up an ADH type in types_
             // throws.
-            foreach(var eg in ll)
+            foreach(var eg in typeGroups)
             {
                 types_[eg.Group] = eg;
             }
-            all_ = l.ToArray();
+            all_ = groups.ToArray();
 
         }
     }

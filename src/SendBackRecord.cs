@@ -35,8 +35,6 @@ public class SendBackRecord : DBItem<SendBackRecord>
     public override bool DBCreate(IDbConnection conn, IDbTransaction tran, ref string err)
     {
         bool ok = false;
-        string flds = "id";
-        if(externalFields.Length > 0) flds += ","+string.Join(",", externalFields);
         // Relies on a unique key in sendbacks so that resending the same member, date and leg
         // overwrites reason and other instead of adding a row.
         string sql = "insert into sendbacks(member,date,leg,reason,other) values(@member,@date,@leg,@reason,@other) "+

@@ -7,7 +7,6 @@ using MapLib;
 using CMN;
 using Trips;
 using TELBELIA.Persistence;
-using Calendar = System.DateTime;
 
 namespace Transport
 {
@@ -101,7 +100,7 @@ namespace Transport
                 return homes_.ContainsKey(t) ? homes_[t] : null;
             }
 
-            public bool Load(IDbConnection conn, Calendar dt, char RouteType, uint[] centers, string shifts)
+            public bool Load(IDbConnection conn, DateTime dt, char RouteType, uint[] centers, string shifts)
             {
                 DBItem<Trip>.List_t trlist = new DBItem<Trip>.List_t();
 
@@ -358,13 +357,13 @@ namespace Transport
                 center.Y = center.Y / items.Length;
                 for (int i = 0; i < items.Length; i++)
                 {
-                    TripsGroup.MapItem hv = items[i] as TripsGroup.MapItem;
-                    DrawCircle dc = selected ? hv.styleSelected(map.ItemScale) : hv.style(map.ItemScale);
+                    TripsGroup.MapItem item = items[i] as TripsGroup.MapItem;
+                    DrawCircle dc = selected ? item.styleSelected(map.ItemScale) : item.style(map.ItemScale);
                     // Each marker sits 25 scaled pixels from the shared center, and a line of its
                     // fill color joins it back to the center.
                     double x = center.X + 25 * map.ItemScale * Math.Cos(start + i * angle);
                     double y = center.Y + 25 * map.ItemScale * Math.Sin(start + i * angle);
-                    dc.Draw(gr, new System.Drawing.PointF((float)x, (float)y), hv.RealTripsCount.ToString());
+                    dc.Draw(gr, new System.Drawing.PointF((float)x, (float)y), item.RealTripsCount.ToString());
                     using (var pen = new System.Drawing.Pen(dc.fillColor, dc.border.Width * map.ItemScale))
                         gr.DrawLine(pen, center, new System.Drawing.PointF((float)x, (float)y));
                 }
