@@ -803,7 +803,7 @@ Partial Public Class TransportDataSet
     Public Delegate Sub TrasportiRowChangeEventHandler(ByVal sender As Object, ByVal e As TrasportiRowChangeEvent)
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub AllegatiRowChangeEventHandler(ByVal sender As Object, ByVal e As AllegatiRowChangeEvent)
-        Partial Public Class AnagraficaDataTable
+    Partial Public Class AnagraficaDataTable
         Inherits Global.System.Data.TypedTableBase(Of AnagraficaRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
